@@ -1,0 +1,50 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmProgress
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.pbarProgress = New System.Windows.Forms.ProgressBar()
+        Me.SuspendLayout()
+        '
+        'pbarProgress
+        '
+        Me.pbarProgress.Location = New System.Drawing.Point(12, 31)
+        Me.pbarProgress.Name = "pbarProgress"
+        Me.pbarProgress.Size = New System.Drawing.Size(263, 23)
+        Me.pbarProgress.TabIndex = 0
+        '
+        'frmProgress
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(287, 85)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.pbarProgress)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.Name = "frmProgress"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Progress..."
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents pbarProgress As System.Windows.Forms.ProgressBar
+End Class
