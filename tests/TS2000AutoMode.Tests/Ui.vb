@@ -15,7 +15,9 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>Runs steps on the UI thread, with frmMain shown (and so loaded).</summary>
+    ''' <summary>
+    ''' Runs steps on the UI thread, with frmMain shown (and so loaded) and set to the radio's port.
+    ''' </summary>
     Friend Sub Run(steps As Action)
         If host Is Nothing Then
             Dim ready As New ManualResetEvent(False)
@@ -32,25 +34,38 @@ Friend Module Ui
         End If
         host.Invoke(Sub()
                         Main.Show()
+                        Main.cboComPort.Text = "COM1"
+                        Main.cboBaud.Text = "9600"
                         steps()
                     End Sub)
     End Sub
 
+    ''' <summary>frmMain's control of that name, or Nothing.</summary>
+    Friend Function Field(name As String) As Control
+        Return Main.Controls.Find(name, True).SingleOrDefault()
+    End Function
+
+    ''' <summary>Clicks a button of frmMain as a user does: its page selected first.</summary>
+    Friend Sub Click(buttonName As String)
+        Dim button = CType(Field(buttonName), Button)
+        Main.tabControlAutoMode.SelectedTab = CType(button.Parent, TabPage)
+        button.PerformClick()
+    End Sub
+
     ''' <summary>
-    ''' From now on, closes each message box that opens with the given answer, and keeps its text.
+    ''' Closes the next message box that opens with the given answer; the list gets its title.
     ''' </summary>
     Friend Function Answer(result As DialogResult) As List(Of String)
-        Dim texts As New List(Of String)
+        Dim titles As New List(Of String)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.Modal AndAlso f.GetType().Name = "MessageBoxForm" Then
-                                           texts.Add(f.Text)
-                                           f.DialogResult = result
-                                       End If
+                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.GetType().Name = "MessageBoxForm").ToArray()
+                                       titles.Add(box.Text)
+                                       box.DialogResult = result
+                                       timer.Dispose()
                                    Next
                                End Sub
         timer.Start()
-        Return texts
+        Return titles
     End Function
 End Module
