@@ -8,6 +8,7 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
     Private host As Control
+    Private answering As System.Windows.Forms.Timer
 
     Friend ReadOnly Property Main As TS_2000_AutoMode.frmMain
         Get
@@ -20,6 +21,8 @@ Friend Module Ui
     ''' </summary>
     Friend Sub Run(steps As Action)
         If host Is Nothing Then
+            ' The program's folder: My.Application.Info names the test runner's.
+            TS_2000_AutoMode.gstrAppPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
             Dim ready As New ManualResetEvent(False)
             Dim loopThread As New Thread(Sub()
                                              host = New Control()
@@ -33,6 +36,7 @@ Friend Module Ui
             ready.WaitOne()
         End If
         host.Invoke(Sub()
+                        answering?.Dispose()
                         Main.Show()
                         Main.cboComPort.Text = "COM1"
                         Main.cboBaud.Text = "9600"
@@ -53,19 +57,28 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' Closes the next message box that opens with the given answer; the list gets its title.
+    ''' Answers the dialogs that open next, in turn: a DialogResult closes a message box with that
+    ''' result, a path picks that file in a file dialog and Nothing cancels it. The list gets each
+    ''' dialog's title.
     ''' </summary>
-    Friend Function Answer(result As DialogResult) As List(Of String)
+    Friend Function Answer(ParamArray answers As Object()) As List(Of String)
         Dim titles As New List(Of String)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.GetType().Name = "MessageBoxForm").ToArray()
-                                       titles.Add(box.Text)
-                                       box.DialogResult = result
-                                       timer.Dispose()
-                                   Next
-                               End Sub
-        timer.Start()
+        answering?.Dispose()
+        answering = New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler answering.Tick,
+            Sub()
+                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso titles.Count < answers.Length).ToArray()
+                    Dim reply = answers(titles.Count)
+                    titles.Add(dialog.Text)
+                    If TypeOf reply Is String Then
+                        dialog.Controls.OfType(Of ComboBox)().ElementAt(1).Text = CStr(reply)
+                        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                    Else
+                        dialog.DialogResult = If(reply Is Nothing, DialogResult.Cancel, CType(reply, DialogResult))
+                    End If
+                Next
+            End Sub
+        answering.Start()
         Return titles
     End Function
 End Module
