@@ -6,10 +6,7 @@ Public NotInheritable Class frmAbout
     ''' </summary>
     Private Sub frmAbout_Load(sender As Object, e As EventArgs) Handles Me.Load
         ApplicationTitle.Text = My.Application.Info.Title
-        Version.Text = System.String.Format("Version: " & My.Application.Info.Version.Major & "." &
-                                   My.Application.Info.Version.Minor & "." &
-                                   My.Application.Info.Version.Build & "." &
-                                   My.Application.Info.Version.Revision)
+        Version.Text = "Version: " & My.Application.Info.Version.ToString()
         Copyright.Text = My.Application.Info.Copyright
     End Sub
 

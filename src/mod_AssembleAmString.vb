@@ -933,7 +933,7 @@ Module mod_AssembleAmString
     ''' </summary>
     Public Sub AssembleGhz02(sender As Object, e As EventArgs)
         gstrAsCmd = "AS301" 'Create command prefix for VFO A
-        gstrNewGhz = frmMain.txtGhzGhz01.Text
+        gstrNewGhz = frmMain.txtGhzGhz02.Text
         gstrNewMhz = frmMain.txtGhzMhz02.Text
         gstrNewKhz = frmMain.txtGhzKhz02.Text
         gstrNewHz = frmMain.txtGhzHz02.Text
@@ -952,7 +952,7 @@ Module mod_AssembleAmString
     ''' </summary>
     Public Sub AssembleGhz03(sender As Object, e As EventArgs)
         gstrAsCmd = "AS302" 'Create command prefix for VFO A
-        gstrNewGhz = frmMain.txtGhzGhz01.Text
+        gstrNewGhz = frmMain.txtGhzGhz03.Text
         gstrNewMhz = frmMain.txtGhzMhz03.Text
         gstrNewKhz = frmMain.txtGhzKhz03.Text
         gstrNewHz = frmMain.txtGhzHz03.Text
@@ -971,7 +971,7 @@ Module mod_AssembleAmString
     ''' </summary>
     Public Sub AssembleGhz04(sender As Object, e As EventArgs)
         gstrAsCmd = "AS303" 'Create command prefix for VFO A
-        gstrNewGhz = frmMain.txtGhzGhz01.Text
+        gstrNewGhz = frmMain.txtGhzGhz04.Text
         gstrNewMhz = frmMain.txtGhzMhz04.Text
         gstrNewKhz = frmMain.txtGhzKhz04.Text
         gstrNewHz = frmMain.txtGhzHz04.Text
@@ -990,7 +990,7 @@ Module mod_AssembleAmString
     ''' </summary>
     Public Sub AssembleGhz05(sender As Object, e As EventArgs)
         gstrAsCmd = "AS304" 'Create command prefix for VFO A
-        gstrNewGhz = frmMain.txtGhzGhz01.Text
+        gstrNewGhz = frmMain.txtGhzGhz05.Text
         gstrNewMhz = frmMain.txtGhzMhz05.Text
         gstrNewKhz = frmMain.txtGhzKhz05.Text
         gstrNewHz = frmMain.txtGhzHz05.Text
@@ -1009,7 +1009,7 @@ Module mod_AssembleAmString
     ''' </summary>
     Public Sub AssembleGhz06(sender As Object, e As EventArgs)
         gstrAsCmd = "AS305" 'Create command prefix for VFO A
-        gstrNewGhz = frmMain.txtGhzGhz01.Text
+        gstrNewGhz = frmMain.txtGhzGhz06.Text
         gstrNewMhz = frmMain.txtGhzMhz06.Text
         gstrNewKhz = frmMain.txtGhzKhz06.Text
         gstrNewHz = frmMain.txtGhzHz06.Text
@@ -1028,7 +1028,7 @@ Module mod_AssembleAmString
     ''' </summary>
     Public Sub AssembleGhz07(sender As Object, e As EventArgs)
         gstrAsCmd = "AS306" 'Create command prefix for VFO A
-        gstrNewGhz = frmMain.txtGhzGhz01.Text
+        gstrNewGhz = frmMain.txtGhzGhz07.Text
         gstrNewMhz = frmMain.txtGhzMhz07.Text
         gstrNewKhz = frmMain.txtGhzKhz07.Text
         gstrNewHz = frmMain.txtGhzHz07.Text
@@ -1047,7 +1047,7 @@ Module mod_AssembleAmString
     ''' </summary>
     Public Sub AssembleGhz08(sender As Object, e As EventArgs)
         gstrAsCmd = "AS307" 'Create command prefix for VFO A
-        gstrNewGhz = frmMain.txtGhzGhz01.Text
+        gstrNewGhz = frmMain.txtGhzGhz08.Text
         gstrNewMhz = frmMain.txtGhzMhz08.Text
         gstrNewKhz = frmMain.txtGhzKhz08.Text
         gstrNewHz = frmMain.txtGhzHz08.Text
@@ -1066,7 +1066,7 @@ Module mod_AssembleAmString
     ''' </summary>
     Public Sub AssembleGhz09(sender As Object, e As EventArgs)
         gstrAsCmd = "AS308" 'Create command prefix for VFO A
-        gstrNewGhz = frmMain.txtGhzGhz01.Text
+        gstrNewGhz = frmMain.txtGhzGhz09.Text
         gstrNewMhz = frmMain.txtGhzMhz09.Text
         gstrNewKhz = frmMain.txtGhzKhz09.Text
         gstrNewHz = frmMain.txtGhzHz09.Text

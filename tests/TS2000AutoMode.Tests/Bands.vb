@@ -12,7 +12,7 @@ Friend Module Bands
     Friend Function NewLines(band As String) As String()
         seed += 1
         Return Enumerable.Range(0, If(band = "Hf", 29, 9)).Select(
-            Function(n) "AS" & Array.IndexOf(Names, band) & n.ToString("00") & If(band = "Ghz", "01", "00") &
+            Function(n) "AS" & Array.IndexOf(Names, band) & n.ToString("00") & If(band = "Ghz", (1 + n Mod 2).ToString("00"), "00") &
                         ((n * 7 + seed) Mod 1000).ToString("000") & ((n * 37 + seed) Mod 1000).ToString("000") &
                         (seed Mod 1000).ToString("000") & "12345679"((n + seed) Mod 8) & ";").ToArray()
     End Function

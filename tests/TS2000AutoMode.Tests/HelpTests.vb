@@ -22,4 +22,16 @@ Public Class HelpTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AboutShowsTheVersion()
+        Ui.Run(Sub()
+                   Main.mnuHelpAbout.PerformClick()
+                   Dim about = TS_2000_AutoMode.My.MyProject.Forms.frmAbout
+                   Assert.True(about.Visible)
+                   Assert.Equal("Version: " & TS_2000_AutoMode.My.Application.Info.Version.ToString(), about.Version.Text)
+                   about.btnOK.PerformClick()
+                   Assert.True(about.IsDisposed)
+               End Sub)
+    End Sub
+
 End Class
