@@ -8,13 +8,18 @@ Friend Module Bands
         {"1"c, "LSB"}, {"2"c, "USB"}, {"3"c, "CW"}, {"4"c, "FM"}, {"5"c, "AM"}, {"6"c, "FSK"}, {"7"c, "CW-R"}, {"9"c, "FSK-R"}}
     Private seed As Integer
 
+    ''' <summary>The AS prefix of each point of the band: AS, the band digit and the point's index.</summary>
+    Friend Function Prefixes(band As String) As String()
+        Return Enumerable.Range(0, If(band = "Hf", 29, 9)).Select(Function(n) "AS" & Array.IndexOf(Names, band) & n.ToString("00")).ToArray()
+    End Function
+
     ''' <summary>A new AS line for each point of the band, as the radio stores them.</summary>
     Friend Function NewLines(band As String) As String()
         seed += 1
-        Return Enumerable.Range(0, If(band = "Hf", 29, 9)).Select(
-            Function(n) "AS" & Array.IndexOf(Names, band) & n.ToString("00") & If(band = "Ghz", (1 + n Mod 2).ToString("00"), "00") &
-                        ((n * 7 + seed) Mod 1000).ToString("000") & ((n * 37 + seed) Mod 1000).ToString("000") &
-                        (seed Mod 1000).ToString("000") & "12345679"((n + seed) Mod 8) & ";").ToArray()
+        Return Prefixes(band).Select(
+            Function(prefix, n) prefix & If(band = "Ghz", (1 + n Mod 2).ToString("00"), "00") &
+                                ((n * 7 + seed) Mod 1000).ToString("000") & ((n * 37 + seed) Mod 1000).ToString("000") &
+                                (seed Mod 1000).ToString("000") & "12345679"((n + seed) Mod 8) & ";").ToArray()
     End Function
 
     Private Function Row(band As String, n As Integer) As Control()
@@ -40,7 +45,7 @@ Friend Module Bands
 
     ''' <summary>The texts of each row of the band's page.</summary>
     Friend Function Rows(band As String) As String()()
-        Return Enumerable.Range(1, If(band = "Hf", 29, 9)).Select(Function(n) Row(band, n).Select(Function(c) c.Text).ToArray()).ToArray()
+        Return Prefixes(band).Select(Function(prefix, n) Row(band, n + 1).Select(Function(c) c.Text).ToArray()).ToArray()
     End Function
 
     Friend Function RowsFor(band As String, lines As String()) As String()()

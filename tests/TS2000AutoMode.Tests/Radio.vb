@@ -18,7 +18,6 @@ Friend Module Radio
 
     ''' <summary>What the radio holds for each point of the band.</summary>
     Friend Function Held(band As String) As String()
-        Dim queries = Enumerable.Range(0, If(band = "Hf", 29, 9)).Select(Function(n) "AS" & Array.IndexOf(Names, band) & n.ToString("00") & ";")
-        Return Ask(String.Concat(queries)).Split({";"c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(line) line & ";").ToArray()
+        Return Ask(String.Concat(Prefixes(band).Select(Function(prefix) prefix & ";"))).Split({";"c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(line) line & ";").ToArray()
     End Function
 End Module
