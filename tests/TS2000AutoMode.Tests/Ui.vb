@@ -24,9 +24,14 @@ Friend Module Ui
             ' The program's folder: My.Application.Info names the test runner's.
             TS_2000_AutoMode.gstrAppPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
             Dim ready As New ManualResetEvent(False)
+            Dim failure As Exception = Nothing ' the display could not be opened: fail the tests rather than wait
             Dim loopThread As New Thread(Sub()
-                                             host = New Control()
-                                             Dim handle = host.Handle
+                                             Try
+                                                 host = New Control()
+                                                 Dim handle = host.Handle
+                                             Catch ex As Exception
+                                                 failure = ex
+                                             End Try
                                              ready.Set()
                                              Application.Run()
                                          End Sub)
@@ -34,6 +39,7 @@ Friend Module Ui
             loopThread.IsBackground = True
             loopThread.Start()
             ready.WaitOne()
+            If failure IsNot Nothing Then Throw failure
         End If
         host.Invoke(Sub()
                         answering?.Dispose()
