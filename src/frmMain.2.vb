@@ -15,6 +15,7 @@ Partial Public Class frmMain
         IO.Directory.CreateDirectory(gstrSetupsPath)
         On Error Resume Next
         IO.File.Copy(gstrAppPath & "\SampleModes.tsa", gstrAppPath & "\Setups\SampleModes.tsa", False)
+        On Error GoTo 0
 
         'set up our COM port...
         cboComPort.Items.Clear()
@@ -180,6 +181,9 @@ Partial Public Class frmMain
         ElseIf cboComPort.Text = "COM24" Then
             lstrComPort = "COM24"
             My.Settings.ComPort = "COM24"
+        Else
+            lstrComPort = cboComPort.Text
+            My.Settings.ComPort = cboComPort.Text
         End If
 
         sPort.PortName = lstrComPort
@@ -231,10 +235,14 @@ Partial Public Class frmMain
             stalblConnState.Text = "Checking Connection..."
             Me.Refresh()
             If sPort.IsOpen = False Then
-                sPort.Open()
-                sPort.WriteLine("ID;") '"Request the TS-2000 ID of the rig
-                System.Threading.Thread.Sleep(250) 'give the rig time to respond
-                lstrResponse = sPort.ReadExisting() 'check the serial line for items in the buffer
+                Try
+                    sPort.Open()
+                    sPort.WriteLine("ID;") '"Request the TS-2000 ID of the rig
+                    System.Threading.Thread.Sleep(250) 'give the rig time to respond
+                    lstrResponse = sPort.ReadExisting() 'check the serial line for items in the buffer
+                Catch ex As Exception
+                    lstrResponse = "" 'the port could not be opened (missing or in use): no answer
+                End Try
                 If lstrResponse = "ID019;" Then 'if these bytes, then this is a Kenwood TS-2000 rig
                     lblnConnState = True
                     My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\DRAVIVEX\T2K_AutoMode\COM", "ComPort", cboComPort.Text)
@@ -284,10 +292,14 @@ Partial Public Class frmMain
         lstrCmd = "AM0;"
 
         If sPort.IsOpen = False Then
-            sPort.Open() 'open the port
-            lblnConnState = True
-            sPort.Write(lstrCmd) 'write the command...
-            sPort.Close() 'close the port
+            Try
+                sPort.Open() 'open the port
+                lblnConnState = True
+                sPort.Write(lstrCmd) 'write the command...
+                sPort.Close() 'close the port
+            Catch ex As Exception
+                MessageBox.Show("Error sending Auto Mode OFF command", "COM Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         ElseIf lblnConnState = False Then
             MessageBox.Show("Error sending Auto Mode OFF command", "COM Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -298,9 +310,13 @@ Partial Public Class frmMain
         lstrCmd = "AM1;"
 
         If sPort.IsOpen = False Then
-            sPort.Open() 'open the port
-            sPort.Write(lstrCmd) 'write the command...
-            sPort.Close() 'close the port
+            Try
+                sPort.Open() 'open the port
+                sPort.Write(lstrCmd) 'write the command...
+                sPort.Close() 'close the port
+            Catch ex As Exception
+                MessageBox.Show("Error sending Auto Mode ON command", "COM Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         ElseIf lblnConnState = False Then
             MessageBox.Show("Error sending Auto Mode ON command", "COM Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If

@@ -15,16 +15,22 @@ Partial Public Class frmMain
         ' All of this runs only when the port is closed on entry; if it is already open, nothing
         ' is sent or read and gblnConnected stays True.
         If Not sPort.IsOpen = True Then
-            sPort.Open()
-            ' Chr(59) is ";", so this sends the query "AM;". The radio is expected to answer
-            ' "AM0;" or "AM1;".
-            sPort.WriteLine("AM" & (Chr(59)))
-            ' 25 ms is the only wait for the reply to "AM;". ReadExisting returns only what has
-            ' arrived by then, which may be nothing.
-            Thread.Sleep(25) 'Wait a few milliseconds
-            ' The reply is compared exactly, so a slow, partial or joined reply (for example
-            ' "AM0;AM0;") falls through to the unknown-response branch.
-            lstrResponse = sPort.ReadExisting 'Capture the status response from the serial port
+            Try
+                sPort.Open()
+                ' Chr(59) is ";", so this sends the query "AM;". The radio is expected to answer
+                ' "AM0;" or "AM1;".
+                sPort.WriteLine("AM" & (Chr(59)))
+                ' 25 ms is the only wait for the reply to "AM;". ReadExisting returns only what has
+                ' arrived by then, which may be nothing.
+                Thread.Sleep(25) 'Wait a few milliseconds
+                ' The reply is compared exactly, so a slow, partial or joined reply (for example
+                ' "AM0;AM0;") falls through to the unknown-response branch.
+                lstrResponse = sPort.ReadExisting 'Capture the status response from the serial port
+            Catch ex As Exception
+                ' A port that cannot be opened (missing or in use) gives no answer, so it is
+                ' handled as an unknown response.
+                lstrResponse = ""
+            End Try
 
             'If the response is "AM0;","AM1;" or "?;" then we're good. Anything else trow up an error.
             If lstrResponse = "AM" & Chr(48) & Chr(59) Then 'If AM0;
@@ -80,11 +86,13 @@ Partial Public Class frmMain
                                         "Have you selected the correct COM port?" & vbNewLine &
                                         "Is the Baud Rate correct?" & vbNewLine & vbNewLine &
                                         "Do you want to try again?", "Please check radio settings...", MessageBoxButtons.YesNo, MessageBoxIcon.Stop)
-                    ' Yes leaves the Select and goes on to the AM0; write below, then returns to
-                    ' the caller.
+                    ' Yes closes the port and runs this check again, which sends the AM0; below
+                    ' itself, then returns to the caller.
                     Case Windows.Forms.DialogResult.Yes
-                        'User clicked the "Yes, Try again" button so do nothing and let the connect procedure run again
-                        Exit Select
+                        'User clicked the "Yes, Try again" button so run the connect procedure again
+                        sPort.Close()
+                        ToggleAutoMode(sender, e)
+                        Exit Sub
                     ' End stops the whole process at once, so no cleanup after this point runs.
                     Case Windows.Forms.DialogResult.No
                         'User clicked the "No, I'm done for now" button so quit

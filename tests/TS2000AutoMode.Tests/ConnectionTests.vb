@@ -34,13 +34,35 @@ Public Class ConnectionTests
                    Main.cboBaud.SelectedItem = "19200"
                    Assert.Equal(19200, Main.sPort.BaudRate)
                    Assert.Equal("19200", TS_2000_AutoMode.My.Settings.BaudRate)
-                   Main.cboComPort.Items.AddRange({"COM24", "COM1"})
-                   Main.cboComPort.SelectedItem = "COM24"
-                   Assert.Equal("COM24", Main.sPort.PortName)
-                   TS_2000_AutoMode.My.Settings.Reload()
-                   Assert.Equal("COM24", TS_2000_AutoMode.My.Settings.ComPort)
+                   Main.cboComPort.Items.AddRange({"COM24", "COM25", "COM1"})
+                   For Each port In {"COM24", "COM25"}
+                       Main.cboComPort.SelectedItem = port
+                       Assert.Equal(port, Main.sPort.PortName)
+                       TS_2000_AutoMode.My.Settings.Reload()
+                       Assert.Equal(port, TS_2000_AutoMode.My.Settings.ComPort)
+                   Next
                    Main.cboComPort.SelectedItem = "COM1"
                    Main.cboBaud.SelectedItem = "9600"
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AMissingPortIsReportedAndAWriteRetriesOnYes()
+        Ui.Run(Sub()
+                   Main.cboComPort.Items.AddRange({"COM25", "COM1"})
+                   Main.cboComPort.SelectedItem = "COM25"
+                   Ui.Click("btnConnect")
+                   Assert.Equal("Connection Failed!", Main.stalblConnState.Text)
+                   Dim titles = Ui.Answer(DialogResult.OK, DialogResult.OK)
+                   Main.rdoAmOn.PerformClick()
+                   Main.rdoAmOff.PerformClick()
+                   Assert.Equal({"COM Error", "COM Error"}, titles)
+                   Dim lines = Bands.NewLines("Vhf")
+                   Bands.Type("Vhf", lines)
+                   titles = Ui.Answer(New Action(Sub() Main.cboComPort.SelectedItem = "COM1"))
+                   Ui.Click("btnWriteVhf")
+                   Assert.Equal({"Please check radio settings..."}, titles)
+                   Assert.Equal(lines, Radio.Held("Vhf"))
                End Sub)
     End Sub
 

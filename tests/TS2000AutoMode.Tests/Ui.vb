@@ -64,8 +64,8 @@ Friend Module Ui
 
     ''' <summary>
     ''' Answers the dialogs that open next, in turn: a DialogResult closes a message box with that
-    ''' result, a path picks that file in a file dialog and Nothing cancels it. The list gets each
-    ''' dialog's title.
+    ''' result, an Action runs and then answers Yes, a path picks that file in a file dialog and
+    ''' Nothing cancels it. The list gets each dialog's title.
     ''' </summary>
     Friend Function Answer(ParamArray answers As Object()) As List(Of String)
         Dim titles As New List(Of String)
@@ -80,6 +80,7 @@ Friend Module Ui
                         dialog.Controls.OfType(Of ComboBox)().ElementAt(1).Text = CStr(reply)
                         dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
                     Else
+                        If TypeOf reply Is Action Then CType(reply, Action)() : reply = DialogResult.Yes
                         dialog.DialogResult = If(reply Is Nothing, DialogResult.Cancel, CType(reply, DialogResult))
                     End If
                 Next
