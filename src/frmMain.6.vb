@@ -42,8 +42,8 @@ Partial Public Class frmMain
         Try
 
             ' Creating the writer creates the file, or empties an existing one, before anything is
-            ' read from the radio.
-            Dim outFileStream As New StreamWriter(gstrSaveFile)
+            ' read from the radio. Using closes it on every way out, a failure included.
+            Using outFileStream As New StreamWriter(gstrSaveFile)
 
             If (File.Exists(gstrSaveFile)) Then
 
@@ -399,14 +399,14 @@ Partial Public Class frmMain
             Else
                 MsgBox("File Does Not Exist")
             End If
+            End Using
         Catch ex As Exception
-            ' An empty path means the user cancelled the dialog, so nothing is shown; this relies
-            ' on the exact .NET Framework message text, and any rewording would turn a cancel into
-            ' an error box.
-            If ex.Message = "Empty path name is not legal." Then
+            ' An empty path means the user cancelled the dialog, so nothing is shown.
+            If gstrSaveFile = "" Then
             Else
                 ' Every other failure, such as a denied path or a failed read or write, is
                 ' reported with its message and ends the save.
+                frmProgress.Dispose()
                 MessageBox.Show(("Error is: " & ex.Message), "Error...")
 
                 Exit Sub

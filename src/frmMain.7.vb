@@ -32,7 +32,7 @@ Partial Public Class frmMain
         ' the constructor throw, so those cases are reported by the Catch below.
         Try
             'Populate the File In...
-            Dim gstrFileIn As New StreamReader(gstrLoadFile)
+            Using gstrFileIn As New StreamReader(gstrLoadFile)
             'Check to make sure the file exists...
             If File.Exists(gstrLoadFile) Then
                 tabControlAutoMode.SelectTab(TabPage1)
@@ -138,11 +138,11 @@ Partial Public Class frmMain
             Else
                 MsgBox("File Does Not Exist")
             End If
+            End Using
         Catch ex As Exception
-            ' An empty path, meaning the dialog was cancelled, leaves the Try silently. The test
-            ' compares the exception's message text exactly, and any other error is shown to the
-            ' user.
-            If ex.Message = "Empty path name is not legal." Then Exit Try
+            ' An empty path, meaning the dialog was cancelled, leaves the Try silently. Any other
+            ' error is shown to the user.
+            If gstrLoadFile = "" Then Exit Try
             MessageBox.Show("Error is: " & ex.Message, "Error...")
         End Try
         ' This runs after every path out of the Try, including a cancel, a load error and a

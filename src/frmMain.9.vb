@@ -19,7 +19,7 @@ Partial Public Class frmMain
             ' A missing file only shows a message; no page is changed and the port is still
             ' checked for closing at the end.
             If File.Exists(gstrLoadFile) Then
-                Dim sr As StreamReader = New StreamReader(gstrLoadFile)
+                Using sr As StreamReader = New StreamReader(gstrLoadFile)
                 Me.tabControlAutoMode.SelectTab(Me.TabPage1)
                 frmProgress.Text = "Loading Factory Default Auto Mode Data..." : frmProgress.Visible = True
                 ' Each line sets the global gstrLoadLine before ParseLoadAllPoints runs, so read,
@@ -85,8 +85,7 @@ Partial Public Class frmMain
                 gstrLoadLine = sr.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)'007
                 gstrLoadLine = sr.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)'008
                 gstrLoadLine = sr.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)'009
-                ' The reader is only closed on this path. An exception thrown while reading goes
-                ' to the Catch with the file still held open.
+                ' An exception thrown while reading goes to the Catch; Using closes the reader then.
                 sr.Close() : frmProgress.Dispose()
                 ToggleAutoMode(sender, e)
                 Dim dlgDefs As DialogResult
@@ -124,6 +123,7 @@ Partial Public Class frmMain
                     ' writing.
                     Me.tabControlAutoMode.SelectTab(Me.TabPage1) : Me.Refresh()
                 End If
+                End Using
             Else
                 MsgBox("File Does Not Exist")
             End If
