@@ -6,21 +6,6 @@ Imports Microsoft
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
-            End If
-        Finally
-            ' In Finally so the base form is still disposed if disposing the components throws.
-            MyBase.Dispose(disposing)
-        End Try
-    End Sub
-
-    'Required by the Windows Form Designer
-
 #Region "Manual Timing"
 
     ''' <summary>
