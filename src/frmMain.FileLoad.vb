@@ -4,7 +4,7 @@ Imports System.Threading
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region "Menu Handlers Part 7..."
+#Region "Menu Handlers..."
 
 
     ''' <summary>
@@ -32,79 +32,79 @@ Partial Public Class frmMain
         ' the constructor throw, so those cases are reported by the Catch below.
         Try
             'Populate the File In...
-            Using gstrFileIn As New StreamReader(gstrLoadFile)
+            Using inFileStream As New StreamReader(gstrLoadFile)
             'Check to make sure the file exists...
             If File.Exists(gstrLoadFile) Then
                 tabControlAutoMode.SelectTab(TabPage1)
                 frmProgress.Text = "Loading Auto Mode Data From Disk..."
                 frmProgress.Visible = True
                 'HF
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf01(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf02(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf03(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf04(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf05(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf06(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf10(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf11(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf12(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf13(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf14(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf15(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf16(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf17(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf18(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf19(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf20(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf21(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf22(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf23(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf24(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf25(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf26(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf27(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf28(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf29(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf01(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf02(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf03(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf04(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf05(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf06(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf10(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf11(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf12(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf13(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf14(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf15(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf16(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf17(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf18(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf19(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf20(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf21(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf22(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf23(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf24(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf25(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf26(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf27(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf28(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateHf29(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
                 'VHF
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf01(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf02(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf03(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf04(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf05(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf06(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf01(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf02(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf03(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf04(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf05(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf06(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateVhf09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
                 'UHF
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf01(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf02(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf03(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf04(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf05(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf06(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf01(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf02(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf03(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf04(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf05(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf06(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateUhf09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
                 'GHz
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz01(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz01(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(2)
                 ' From here the step is 1 instead of 2. The increments add up to 104: 47 entries
                 ' at 2 each is 94, then 2 for GHz01 and 8 for the remaining GHz entries.
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz02(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz03(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz04(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz05(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz06(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
-                gstrLoadLine = gstrFileIn.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz02(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz03(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz04(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz05(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz06(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz07(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz08(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
+                gstrLoadLine = inFileStream.ReadLine() : ParseLoadAllPoints(sender, e) : PopulateGhz09(sender, e) : Thread.Sleep(5) : frmProgress.pbarProgress.Increment(1)
                 'Completed
-                gstrFileIn.Close()
+                inFileStream.Close()
                 frmProgress.Dispose()
                 ToggleAutoMode(sender, e)
-                Dim result As MessageBoxButtons
+                Dim result As DialogResult
                 result = MessageBox.Show("Your current TS-2000 Auto Mode Settings  " &
                                          vbCrLf &
                                          "have been successfully loaded from disk!" & vbCrLf & vbCrLf &

@@ -229,47 +229,47 @@ Partial Public Class frmMain
         ' VHF is band 1 with entries 100 to 108. Progress goes 10, 20, …, 90, one step of 10 per
         ' entry.
         gstrAsCmd = "AS100;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf01(sender, e)
         frmProgress.pbarProgress.Value = 10
 
         gstrAsCmd = "AS101;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf02(sender, e)
         frmProgress.pbarProgress.Value = 20
 
         gstrAsCmd = "AS102;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf03(sender, e)
         frmProgress.pbarProgress.Value = 30
 
         gstrAsCmd = "AS103;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf04(sender, e)
         frmProgress.pbarProgress.Value = 40
 
         gstrAsCmd = "AS104;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf05(sender, e)
         frmProgress.pbarProgress.Value = 50
 
         gstrAsCmd = "AS105;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf06(sender, e)
         frmProgress.pbarProgress.Value = 60
 
         gstrAsCmd = "AS106;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf07(sender, e)
         frmProgress.pbarProgress.Value = 70
 
         gstrAsCmd = "AS107;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf08(sender, e)
         frmProgress.pbarProgress.Value = 80
 
         gstrAsCmd = "AS108;"
-        ParseVHfPoints(sender, e)
+        ParseVhfPoints(sender, e)
         PopulateVhf09(sender, e)
         frmProgress.pbarProgress.Value = 90
 

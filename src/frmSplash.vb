@@ -12,10 +12,10 @@ Partial Public NotInheritable Class frmSplash
         ApplicationTitle.Text = "Kenwood®" & vbCrLf & "Model TS-2000" & vbCrLf & "Auto Mode" & vbCrLf & "Memory Management" & vbCrLf & "Software"
 
         'Format product version.
-        Version.Text = System.String.Format("Version: " & My.Application.Info.Version.Major & "." &
+        Version.Text = "Version: " & My.Application.Info.Version.Major & "." &
                                    My.Application.Info.Version.Minor & "." &
                                    My.Application.Info.Version.Build & "." &
-                                   My.Application.Info.Version.Revision)
+                                   My.Application.Info.Version.Revision
 
         Copyright.Text = My.Application.Info.Copyright
 

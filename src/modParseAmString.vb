@@ -52,7 +52,7 @@ Module modParseAmString
     ''' Identical to ParseHfPoints except for a fixed 150 ms wait in place of gintParseTiming.
     ''' ParseUhfPoints and ParseGhzPoints are the same again.
     ''' </summary>
-    Sub ParseVHfPoints(sender As System.Object, e As System.EventArgs)
+    Sub ParseVhfPoints(sender As System.Object, e As System.EventArgs)
         If frmMain.sPort.IsOpen Then
         Else
             frmMain.sPort.Open()

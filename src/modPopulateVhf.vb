@@ -2,7 +2,7 @@
 ''' Fills or clears the nine VHF slots on frmMain. Each sub has the event-handler signature so it
 ''' can be attached to a control event; sender and e are never read.
 ''' </summary>
-Module modPopulateVfh
+Module modPopulateVhf
 
     ''' <summary>
     ''' Empties the MHz, kHz, Hz and mode fields of slots 01 to 09, then forces an immediate repaint

@@ -2,7 +2,7 @@
 ''' Fills or clears the nine UHF slots on frmMain. Each sub has the event-handler signature so it
 ''' can be attached to a control event; sender and e are never read.
 ''' </summary>
-Module modPopulateUfh
+Module modPopulateUhf
 
     ''' <summary>
     ''' Empties all four fields of every slot, 01 to 09, and then repaints the window at once
